@@ -3,6 +3,8 @@ Public Class Form1
     Dim x, y As Int16 'переменные для перемещения за окном
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Under Mono the Web tab is placed only when it is added again once the form has its window.
+        TabControl1.TabPages.Remove(TabPage3) : TabControl1.TabPages.Add(TabPage3)
 
 
         'игра поискать если не найдется хрен с ним
