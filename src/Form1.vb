@@ -90,7 +90,7 @@ Public Class Form1
         For i = 0 To files.GetUpperBound(0)
             ' The base game archives are left off the list, so only extra .bfs files can be
             ' switched on or off.
-            If files(i).Name <> "patch1.bfs" And files(i).Name <> "fo2a.bfs" And files(i).Name <> "fo2b.bfs" And files(i).Name <> "fo2c.bfs" Then CheckedListBox1.Items.Add(files(i))
+            If files(i).Name <> "patch1.bfs" And files(i).Name <> "fo2a.bfs" And files(i).Name <> "fo2b.bfs" And files(i).Name <> "fo2c.bfs" Then CheckedListBox1.Items.Add(files(i).Name)
         Next
 
         'UI модов - mod GUI
