@@ -12,13 +12,12 @@ Module Helpers
     Public LastMessageBox As String
 
     ' A new game folder holding FlatOut2.exe becomes the current folder.
-    Function NewGameFolder() As String
+    Sub NewGameFolder()
         Dim dir = Path.Combine(Path.GetTempPath(), "fo2test_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         File.WriteAllText(Path.Combine(dir, "FlatOut2.exe"), "")
         Environment.CurrentDirectory = dir
-        Return dir
-    End Function
+    End Sub
 
     ' Waits until the next few seconds hold none at which Form1_Load or Button1_Click acts
     ' differently.

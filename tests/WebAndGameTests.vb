@@ -38,7 +38,7 @@ Public Class WebAndGameTests
 
     <Fact>
     Public Sub Go_StartsTheGameWithTheCommandLineShownInLabel4()
-        Dim dir = NewGameFolder()
+        NewGameFolder()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "FlatOut2.exe"), "FlatOut2.exe", True)
         Process.Start("chmod", "+x FlatOut2.exe").WaitForExit()
         File.WriteAllLines("FlatOut2_manager_baze.txt", {"127.0.0.2"})
