@@ -286,9 +286,14 @@ Public Class Form1
             End If
 
             Dim ips As String
-            ' Takes the first address the host name resolves to. For the Player values listed
-            ' below, a fixed address replaces it.
-            ips = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName()).AddressList(0).ToString
+            ' Takes the first IPv4 address the host name resolves to that is not link-local
+            ' (169.254.x.x), else the first address. For the Player values listed below, a fixed
+            ' address replaces it.
+            Dim adrs = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName()).AddressList
+            ips = adrs(0).ToString
+            For Each adr In adrs
+                If adr.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork AndAlso Not adr.ToString.StartsWith("169.254.") Then ips = adr.ToString : Exit For
+            Next
 
             Select Case Player
                 Case "Racer01" : ips = "172.21.24.177"
@@ -510,12 +515,11 @@ Public Class Form1
     End Sub
 
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+        ' A double-click raises MouseClick first, which has toggled the window already, so the
+        ' double-click only brings it back.
         If Visible = False Then
             Me.Visible = True
             Activate()
-        Else : If Visible = True Then
-                Me.Visible = False
-            End If
         End If
     End Sub
 End Class

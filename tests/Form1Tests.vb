@@ -83,7 +83,26 @@ Public Class Form1Tests
         f.RadioButton2.Checked = True
         Pump(300)
         Assert.Equal("FlatOut2.exe -profilenr=1 -host -public_addr=" & ip, f.Label4.Text)
+
+        ' A host whose first address is link-local: for a moment this thread goes into a network
+        ' namespace whose first interface has 169.254.7.7 and whose second has 10.11.12.13.
+        Dim ns = "fo2test" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        For Each args In {"netns add " & ns, $"-n {ns} link add v0 type veth peer name v1",
+                          $"-n {ns} addr add 169.254.7.7/16 dev v1", $"-n {ns} addr add 10.11.12.13/24 dev v0",
+                          $"-n {ns} link set v0 up", $"-n {ns} link set v1 up"}
+            Process.Start("ip", args).WaitForExit()
+        Next
+        Using home = File.OpenRead("/proc/thread-self/ns/net"), other = File.OpenRead("/var/run/netns/" & ns)
+            setns(other.SafeFileHandle.DangerousGetHandle().ToInt32(), 0)
+            Pump(300)
+            setns(home.SafeFileHandle.DangerousGetHandle().ToInt32(), 0)
+        End Using
+        Process.Start("ip", "netns del " & ns).WaitForExit()
+        Assert.Equal("FlatOut2.exe -profilenr=1 -host -public_addr=10.11.12.13", f.Label4.Text)
     End Sub
+
+    ' Moves the calling thread into the namespace that fd names.
+    Private Declare Function setns Lib "libc" (ByVal fd As Integer, ByVal nstype As Integer) As Integer
 
     <Fact>
     Public Sub Window_HidesShowsFromTheTrayAndIsDraggedByItsTitle()
