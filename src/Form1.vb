@@ -229,29 +229,29 @@ Public Class Form1
         TimerZn += 1
 
         'общий блок
-        Dim startAnah, PriceS, oneOne, twoTwo As String
-        startAnah = "FlatOut2.exe -profilenr=" : PriceS = ComboBox1.Text
+        Dim StartS, Profile, Password, PasswordS As String
+        StartS = "FlatOut2.exe -profilenr=" : Profile = ComboBox1.Text
 
         'пароль
         If RadioButton13.Checked = True Then
             TextBox3.Enabled = False
-            twoTwo = ""
-            oneOne = ""
+            PasswordS = ""
+            Password = ""
         ElseIf RadioButton14.Checked = True Then
             TextBox3.Enabled = True
-            twoTwo = " -password="
-            oneOne = TextBox3.Text
+            PasswordS = " -password="
+            Password = TextBox3.Text
         End If
 
         'блок xml
-        Dim returnToVas, returntoValis As String
+        Dim ExportS, ExportExt As String
         ' With XML turned on, the file name becomes -exportstats=<name>.xml.
-        If RadioButton3.Checked = True Then : returnToVas = " -exportstats=" & TextBox1.Text : returntoValis = ".xml" : TextBox1.Enabled = True
-        ElseIf RadioButton4.Checked = True Then : returnToVas = "" : returntoValis = "" : TextBox1.Enabled = False
+        If RadioButton3.Checked = True Then : ExportS = " -exportstats=" & TextBox1.Text : ExportExt = ".xml" : TextBox1.Enabled = True
+        ElseIf RadioButton4.Checked = True Then : ExportS = "" : ExportExt = "" : TextBox1.Enabled = False
         End If
 
         'блок вид игры (зависит от выбранного)
-        Dim VidIgri, TominousSapien, IP, TimeoutS, JoinS As String
+        Dim VidIgri, Timeout, IP, TimeoutS, JoinS As String
 
         If RadioButton5.Checked = True Then 'игра клиенская
             GroupBox7.Enabled = True
@@ -261,14 +261,14 @@ Public Class Form1
             ElseIf RadioButton2.Checked = True Then : VidIgri = " -host"
             End If
 
-            TimeoutS = " -join_timeout=" : TominousSapien = TextBox2.Text
+            TimeoutS = " -join_timeout=" : Timeout = TextBox2.Text
             ' With no server selected, SelectedItem is Nothing and -join= is left empty.
             JoinS = " -join=" : IP = ListBox1.SelectedItem()
 
             ' Example with client, lan, profile 1, no password, no XML and timeout 30:
             ' "FlatOut2.exe -profilenr=1 -lan -join_timeout=30 -join=" followed by the selected
             ' server.
-            Label4.Text = startAnah & PriceS & VidIgri & twoTwo & oneOne & returnToVas & returntoValis & TimeoutS & TominousSapien & JoinS & IP
+            Label4.Text = StartS & Profile & VidIgri & PasswordS & Password & ExportS & ExportExt & TimeoutS & Timeout & JoinS & IP
 
         ElseIf RadioButton6.Checked = True Then  'игра серверская
 
@@ -310,8 +310,8 @@ Public Class Form1
                 Case "Racer12" : ips = "172.23.8.18"
             End Select
 
-            Dim forceok = " -public_addr="
-            Label4.Text = startAnah & PriceS & VidIgri & twoTwo & oneOne & returnToVas & returntoValis & forceok & ips
+            Dim PublicS = " -public_addr="
+            Label4.Text = StartS & Profile & VidIgri & PasswordS & Password & ExportS & ExportExt & PublicS & ips
 
         End If
         
