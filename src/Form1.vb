@@ -15,17 +15,17 @@ Public Class Form1
         End If
 
         'встречающая картинка
-        Dim FlatOut As New Form3
-        FlatOut.Show()
+        Dim Welcome As New Form3
+        Welcome.Show()
         Timer1.Enabled = True
 
         'конфигурационный файл
         Dim str(1) As String
 
-        Dim a = "FlatOut2_manager_config.cfg"
+        Dim ConfigFile = "FlatOut2_manager_config.cfg"
 
-        If System.IO.File.Exists(a) Then
-            Dim zapis As System.IO.StreamReader = System.IO.File.OpenText(a)
+        If System.IO.File.Exists(ConfigFile) Then
+            Dim zapis As System.IO.StreamReader = System.IO.File.OpenText(ConfigFile)
             str(1) = zapis.ReadLine()
 
             'выбор между серв-клиент
@@ -64,10 +64,10 @@ Public Class Form1
 
         'пытаемся подгрузить базу серверов
         Dim str2(1) As String
-        Dim b = "FlatOut2_manager_baze.txt"
+        Dim ServersFile = "FlatOut2_manager_baze.txt"
 
-        If System.IO.File.Exists(b) Then
-            Dim zapis As System.IO.StreamReader = System.IO.File.OpenText(b)
+        If System.IO.File.Exists(ServersFile) Then
+            Dim zapis As System.IO.StreamReader = System.IO.File.OpenText(ServersFile)
 
             str2(1) = zapis.ReadLine()
             Do While Val(str2(1)) <> 0
@@ -95,10 +95,10 @@ Public Class Form1
 
         'UI модов - mod GUI
         Dim mody(1) As String
-        Dim c = "patch"
+        Dim PatchFile = "patch"
 
-        If System.IO.File.Exists(c) Then
-            Dim zapis2 As System.IO.StreamReader = System.IO.File.OpenText(c)
+        If System.IO.File.Exists(PatchFile) Then
+            Dim zapis2 As System.IO.StreamReader = System.IO.File.OpenText(PatchFile)
             mody(1) = zapis2.ReadLine()
             Dim j1 As Int16 = 0
             ' A Nothing returned at the end of the file compares equal to "", so the loop ends
@@ -201,10 +201,10 @@ Public Class Form1
         ' Закрываем файл
         MyFileStream.Close()
 
-        Dim chs As Int16 = DateTime.Now.Second
+        Dim TimeSec As Int16 = DateTime.Now.Second
         ' The settings are saved first either way. At seconds 11, 24 and 37 a message is shown and
         ' the program stays open.
-        If chs = 24 Or chs = 37 Or chs = 11 Then _
+        If TimeSec = 24 Or TimeSec = 37 Or TimeSec = 11 Then _
         MessageBox.Show("Может лучше чуток погонять?, " & Player, "Окно убеждения") Else Application.Exit()
 
     End Sub
@@ -388,8 +388,8 @@ Public Class Form1
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         'добавляет новый сервер в базу данных
-        Dim Test_form2 As New Form2
-        Test_form2.Show()
+        Dim AddServer As New Form2
+        AddServer.Show()
 
     End Sub
 
@@ -409,17 +409,17 @@ Public Class Form1
             tw.Write("patch1.bfs", 1, 50)
         End If
 
-        Dim j, q As Object
-        Dim chs As Int16
-        For chs = 0 To CheckedListBox1.CheckedItems.Count - 1
-            j = CheckedListBox1.GetItemText(CheckedListBox1.CheckedItems.Item(chs))
+        Dim moda, q As Object
+        Dim i As Int16
+        For i = 0 To CheckedListBox1.CheckedItems.Count - 1
+            moda = CheckedListBox1.GetItemText(CheckedListBox1.CheckedItems.Item(i))
             ' Each checked mod goes on its own line, and the last one has no trailing line break.
             ' The reader stops at the first empty line, so a blank line would hide the names after
             ' it.
-            If chs < CheckedListBox1.CheckedItems.Count - 1 Then
-                tw.WriteLine(j, 1, 50)
+            If i < CheckedListBox1.CheckedItems.Count - 1 Then
+                tw.WriteLine(moda, 1, 50)
             Else
-                tw.Write(j, 1, 50)
+                tw.Write(moda, 1, 50)
             End If
         Next
 
@@ -489,8 +489,8 @@ Public Class Form1
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         'вызов формы About
-        Dim FlatOut As New Form4
-        FlatOut.Show()
+        Dim About As New Form4
+        About.Show()
 
     End Sub
 
