@@ -141,7 +141,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub Labe2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseDown
+    Private Sub Label2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseDown
 
         ' Stores the cursor's offset from the form's corner. The move handler uses it to keep that
         ' offset while the form is dragged.
@@ -150,7 +150,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label2_MouseMove1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseMove
+    Private Sub Label2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseMove
 
         If System.Windows.Forms.Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
 
@@ -161,7 +161,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' Создаем файл
         Dim Path As String = "FlatOut2_manager_config.cfg"
