@@ -117,20 +117,19 @@ Public Class Form1
 
         'настраиваем UI в зависимости от времени суток
         Dim TimeK As String = "Хай, "
-        ' The hour string is converted to a number for the comparison. The branches are tested in
-        ' ascending order, so each one covers the hours from the bound before it. For example, 17
-        ' falls under the third greeting.
-        If TimeOfDay.Hour.ToString < 8 Then : TimeK = "Дай поспать программе, "
-        ElseIf TimeOfDay.Hour.ToString < 16 Then : TimeK = "Работать надо, а не в игрушки играть, "
-        ElseIf TimeOfDay.Hour.ToString < 19 Then : TimeK = "Чето хоцца погоняти, "
-        ElseIf TimeOfDay.Hour.ToString < 22 Then : TimeK = "Пора бы кого-нибудь обогнать, "
-        ElseIf TimeOfDay.Hour.ToString < 24 Then : TimeK = "Плохо ездить не запретишь, "
+        ' The branches are tested in ascending order, so each one covers the hours from the bound
+        ' before it. For example, 17 falls under the third greeting.
+        If TimeOfDay.Hour < 8 Then : TimeK = "Дай поспать программе, "
+        ElseIf TimeOfDay.Hour < 16 Then : TimeK = "Работать надо, а не в игрушки играть, "
+        ElseIf TimeOfDay.Hour < 19 Then : TimeK = "Чето хоцца погоняти, "
+        ElseIf TimeOfDay.Hour < 22 Then : TimeK = "Пора бы кого-нибудь обогнать, "
+        ElseIf TimeOfDay.Hour < 24 Then : TimeK = "Плохо ездить не запретишь, "
         End If
 
         Label1.Text = TimeK & Player & "!"
 
         'пасхальные пасхалки - easter eggs
-        Dim TimeSec As Single = System.DateTime.Now.Second
+        Dim TimeSec As Int16 = System.DateTime.Now.Second
         ' These checks depend on the second at load time. Seconds 49 and 57 to 59 close the
         ' program.
         If TimeSec = 44 Then Button24.Visible = True
@@ -154,9 +153,9 @@ Public Class Form1
 
         If System.Windows.Forms.Control.MouseButtons = Windows.Forms.MouseButtons.Left Then
 
-            ' This reduces to MousePosition.X - x, so the form follows the cursor without jumping.
-            Me.Left = Me.Location.X + (System.Windows.Forms.Control.MousePosition.X - Me.Location.X) - x
-            Me.Top = Me.Location.Y + (System.Windows.Forms.Control.MousePosition.Y - Me.Location.Y) - y
+            ' The form keeps the cursor's offset, so it follows the cursor without jumping.
+            Me.Left = System.Windows.Forms.Control.MousePosition.X - x
+            Me.Top = System.Windows.Forms.Control.MousePosition.Y - y
 
         End If
     End Sub
@@ -409,7 +408,7 @@ Public Class Form1
             tw.Write("patch1.bfs", 1, 50)
         End If
 
-        Dim moda, q As Object
+        Dim moda As Object
         Dim i As Int16
         For i = 0 To CheckedListBox1.CheckedItems.Count - 1
             moda = CheckedListBox1.GetItemText(CheckedListBox1.CheckedItems.Item(i))
@@ -440,9 +439,8 @@ Public Class Form1
             Dim moda = zapis.ReadLine
 
             For i = 0 To CheckedListBox1.Items.Count - 1
-                ' Every mod is unchecked first (0 becomes False), so only the names in "patch" end
-                ' up checked.
-                CheckedListBox1.SetItemChecked(i, 0)
+                ' Every mod is unchecked first, so only the names in "patch" end up checked.
+                CheckedListBox1.SetItemChecked(i, False)
             Next
             Do While moda <> ""
                 For z = 0 To CheckedListBox1.Items.Count - 1
